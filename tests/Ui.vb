@@ -1,0 +1,54 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Opens a real WC2018 window and reaches its controls by name, raising their events as a user
+''' would, since the handlers are Private.
+''' </summary>
+Module Ui
+
+    Function Open() As WCal2018.WC2018
+        Dim form As New WCal2018.WC2018
+        form.Show()
+        Return form
+    End Function
+
+    Function Find(Of T As Control)(form As Form, name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    Function Text(form As Form, name As String) As String
+        Return form.Controls.Find(name, True)(0).Text
+    End Function
+
+    Sub Type(form As Form, ParamArray boxesAndValues() As String)
+        For i As Integer = 0 To boxesAndValues.Length - 1 Step 2
+            Find(Of TextBoxX)(form, boxesAndValues(i)).Text = boxesAndValues(i + 1)
+        Next
+    End Sub
+
+    ''' <summary>Calls the control's protected On… method, as Windows Forms does for user input.</summary>
+    Sub Raise(target As Control, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    Sub Click(form As Form, name As String)
+        Raise(form.Controls.Find(name, True)(0), "OnClick", EventArgs.Empty)
+    End Sub
+
+    Function Mouse(x As Integer, y As Integer) As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+    End Function
+
+    Function Key(form As Form, box As String, c As Char) As Boolean
+        Dim e As New KeyPressEventArgs(c)
+        Raise(Find(Of TextBoxX)(form, box), "OnKeyPress", e)
+        Return e.Handled
+    End Function
+
+    Function ToolTip(form As Form) As ToolTip
+        Return CType(form.GetType().GetProperty("ToolTip1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), ToolTip)
+    End Function
+
+End Module
