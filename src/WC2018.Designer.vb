@@ -1410,7 +1410,7 @@ Partial Class WC2018
         Me.ToolTip1.IsBalloon = True
         Me.ToolTip1.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
         'HelpProvider1
-        Me.HelpProvider1.HelpNamespace = "G:\Softwares\My Softwares\WCal Help\WCal help1.chm"
+        Me.HelpProvider1.HelpNamespace = Application.StartupPath & "\WCal Help.chm"
         'WC2018
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
