@@ -1,7 +1,5 @@
 Public Class InputTests
 
-    Shared ReadOnly Boxes As String() = {"TextBoxX1", "TextBoxX2", "TextBoxX3", "TextBoxX4", "TextBoxX5", "TextBoxX6", "TextBoxX7", "TextBoxX8", "TextBoxX9", "TextBoxX10", "TextBoxX11", "TextBoxX13"}
-
     <Fact>
     Sub Every_box_takes_digits_backspace_space_comma_and_one_dot_only()
         Using f = Open()

@@ -15,8 +15,8 @@ Public Class StartTests
                         mainAfter = watch.ElapsedMilliseconds
                         Dim slider = Find(Of PageSlider)(open, "PageSlider1")
                         pageShown = slider.ClientRectangle.Contains(Find(Of PageSliderPage)(open, "PageSliderPage1").Bounds)
-                        For Each box In {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 13}
-                            inputs.Add(Text(open, "TextBoxX" & box))
+                        For Each box In Boxes
+                            inputs.Add(Text(open, box))
                         Next
                         Click(open, "Label2")
                         Exit For

@@ -8,6 +8,9 @@ Imports System.Reflection
 ''' </summary>
 Module Ui
 
+    ''' <summary>Every input box of the three calculators.</summary>
+    Friend ReadOnly Boxes As String() = {"TextBoxX1", "TextBoxX2", "TextBoxX3", "TextBoxX4", "TextBoxX5", "TextBoxX6", "TextBoxX7", "TextBoxX8", "TextBoxX9", "TextBoxX10", "TextBoxX11", "TextBoxX13"}
+
     Function Open() As WCal2018.WC2018
         Dim form As New WCal2018.WC2018
         form.Show()

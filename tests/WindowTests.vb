@@ -11,8 +11,8 @@ Public Class WindowTests
             Type(f, "TextBoxX13", "7", "TextBoxX11", "100", "TextBoxX10", "100", "TextBoxX9", "100", "TextBoxX8", "25")
             Type(f, "TextBoxX1", "40", "TextBoxX2", "10")
             Find(Of Button)(f, "Button1").PerformClick()
-            For Each box In {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 13}
-                Assert.Equal("0", Text(f, "TextBoxX" & box))
+            For Each box In Boxes
+                Assert.Equal("0", Text(f, box))
             Next
             For Each label In {"LabelX28", "LabelX32", "LabelX35", "LabelX54", "LabelX55"}
                 Assert.Equal("", Text(f, label))
