@@ -22,7 +22,7 @@ Module Ui
     End Function
 
     Function Text(form As Form, name As String) As String
-        Return form.Controls.Find(name, True)(0).Text
+        Return Find(Of Control)(form, name).Text
     End Function
 
     Sub Type(form As Form, ParamArray boxesAndValues() As String)
@@ -37,7 +37,7 @@ Module Ui
     End Sub
 
     Sub Click(form As Form, name As String)
-        Raise(form.Controls.Find(name, True)(0), "OnClick", EventArgs.Empty)
+        Raise(Find(Of Control)(form, name), "OnClick", EventArgs.Empty)
     End Sub
 
     Function Mouse(x As Integer, y As Integer) As MouseEventArgs

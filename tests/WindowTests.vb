@@ -47,7 +47,7 @@ Public Class WindowTests
     Sub Title_bar_minimises_drags_the_window_and_lights_its_buttons()
         Using f = Open()
             For Each handle In {"Panel4", "Label11", "PictureBox1"}
-                Dim grip = f.Controls.Find(handle, True)(0)
+                Dim grip = Find(Of Control)(f, handle)
                 Dim start = f.Location
                 Raise(grip, "OnMouseDown", Mouse(10, 10))
                 Raise(grip, "OnMouseMove", Mouse(14, 15))
@@ -83,7 +83,7 @@ Public Class WindowTests
                 Assert.True(about.Visible)
                 Assert.Same(Find(Of Panel)(f, "Panel2"), about.Parent)
                 Assert.False(pages.Visible)
-                Assert.Contains("Version 2.1.2018", about.Controls.Find("Label1", False)(0).Text)
+                Assert.Contains("Version 2.1.2018", Text(about, "Label1"))
                 Find(Of Button)(about, "Button1").PerformClick()
                 Assert.False(about.Visible)
                 Assert.True(pages.Visible)
