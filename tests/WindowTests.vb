@@ -63,7 +63,6 @@ Public Class WindowTests
             Assert.Equal({Color.AliceBlue, Color.Black}, {close.BackColor, close.ForeColor})
             Raise(close, "OnMouseLeave", EventArgs.Empty)
             Assert.Equal({Color.Transparent, Color.Lavender}, {close.BackColor, close.ForeColor})
-
         End Using
         ' Without a window manager, Xvfb keeps a shown window as it is; a window not yet shown
         ' keeps the state that _ asks for.
