@@ -10,8 +10,7 @@ Public Class HelpTests
         Dim help = Path.Combine(Path.GetDirectoryName(New Uri(GetType(WCal2018.WC2018).Assembly.CodeBase).LocalPath), "WCal Help.chm")
         Assert.Equal("ITSF", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(help), 0, 4))
         Using f As New WCal2018.WC2018
-            Dim provider = CType(f.GetType().GetProperty("HelpProvider1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), HelpProvider)
-            Assert.Equal(Application.StartupPath & "\WCal Help.chm", provider.HelpNamespace)
+            Assert.Equal(Application.StartupPath & "\WCal Help.chm", Part(Of HelpProvider)(f, "HelpProvider1").HelpNamespace)
         End Using
     End Sub
 

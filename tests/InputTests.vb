@@ -44,8 +44,8 @@ Public Class InputTests
         Using f = Open()
             Raise(Find(Of TextBoxX)(f, "TextBoxX3"), "OnMouseHover", EventArgs.Empty)
             Raise(Find(Of Slider)(f, "Slider1"), "OnMouseHover", EventArgs.Empty)
-            Assert.Equal("TDS Range 0 - 10000 ppm", ToolTip(f).GetToolTip(Find(Of TextBoxX)(f, "TextBoxX3")))
-            Assert.Equal("Calcium ion concentration Range 0 - 1000 mg/l", ToolTip(f).GetToolTip(Find(Of Slider)(f, "Slider1")))
+            Assert.Equal("TDS Range 0 - 10000 ppm", Part(Of ToolTip)(f, "ToolTip1").GetToolTip(Find(Of TextBoxX)(f, "TextBoxX3")))
+            Assert.Equal("Calcium ion concentration Range 0 - 1000 mg/l", Part(Of ToolTip)(f, "ToolTip1").GetToolTip(Find(Of Slider)(f, "Slider1")))
         End Using
     End Sub
 

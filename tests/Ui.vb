@@ -50,8 +50,9 @@ Module Ui
         Return e.Handled
     End Function
 
-    Function ToolTip(form As Form) As ToolTip
-        Return CType(form.GetType().GetProperty("ToolTip1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), ToolTip)
+    ''' <summary>A component of the form, such as ToolTip1, that its Controls do not hold.</summary>
+    Function Part(Of T)(form As Form, name As String) As T
+        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), T)
     End Function
 
 End Module
