@@ -32,7 +32,7 @@ Partial Public Class WC2018
         TextBoxX6.Text = 0
         TextBoxX7.Text = 0
         ' Setting the fields to 0 runs LSI_calculation with zero hardness, which blanks the
-        ' numbers but not this text, so the status label is reset here.
+        ' numbers and this text; the status label is reset here as well.
         LabelX23.Text = ""
         LabelX23.BackColor = Color.Transparent
 
@@ -157,9 +157,9 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX4_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX4.TextChanged
 
-        ' Skips the empty box left after backspacing out every digit, since the conversions below
-        ' fail on "".
-        If TextBoxX4.Text = "" Then
+        ' Skips text that is no number yet, such as the empty box left after backspacing out every
+        ' digit or a lone dot, since the conversions below fail on it.
+        If Not IsNumeric(TextBoxX4.Text) Then
             Exit Sub
         End If
 
@@ -208,7 +208,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX3_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX3.TextChanged
 
-        If TextBoxX3.Text = "" Then
+        If Not IsNumeric(TextBoxX3.Text) Then
             Exit Sub
         End If
 
@@ -252,7 +252,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX5_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX5.TextChanged
 
-        If TextBoxX5.Text = "" Then
+        If Not IsNumeric(TextBoxX5.Text) Then
             Exit Sub
         End If
 
@@ -296,7 +296,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX6_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX6.TextChanged
 
-        If TextBoxX6.Text = "" Then
+        If Not IsNumeric(TextBoxX6.Text) Then
             Exit Sub
         End If
 
@@ -341,7 +341,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX7_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX7.TextChanged
 
-        If TextBoxX7.Text = "" Then
+        If Not IsNumeric(TextBoxX7.Text) Then
             Exit Sub
         End If
 
@@ -356,13 +356,13 @@ Partial Public Class WC2018
     End Sub
     ''''''''''''''''''''''''''''''''''''''''''
     Sub LSI_calculation()
-        ' Val ignores spaces and stops at the first character it cannot read, so "1 000" reads as
-        ' 1000 but "1,000" reads as 1. Empty text reads as 0.
-        Dim half_pH = Val(TextBoxX4.Text)
-        Dim tds As Double = Val(TextBoxX3.Text)
-        Dim calHard = Val(TextBoxX5.Text)
-        Dim TAlk = Val(TextBoxX6.Text)
-        Dim tmp_F = Val(TextBoxX7.Text)
+        ' CultureVal, like Val, ignores spaces and stops at the first character it cannot read, so
+        ' "1 000" reads as 1000 but "1,000" reads as 1. Empty text reads as 0.
+        Dim half_pH = CultureVal(TextBoxX4.Text)
+        Dim tds As Double = CultureVal(TextBoxX3.Text)
+        Dim calHard = CultureVal(TextBoxX5.Text)
+        Dim TAlk = CultureVal(TextBoxX6.Text)
+        Dim tmp_F = CultureVal(TextBoxX7.Text)
 
         ''**** determing parameters to calculate langiler index*****'
         Dim tmp_C As Double = tmp_F * 9 / 5 + 32
@@ -391,10 +391,11 @@ Partial Public Class WC2018
             Case Is >= 1000
                 lgIndex = half_pH + C_7 + C_8 + C_9 - 12.2
         End Select
-        ' Reached whenever hardness or alkalinity is zero, as on startup. It blanks the numbers
-        ' and the status colour but leaves the LabelX23 text as it was.
+        ' Reached whenever hardness or alkalinity is zero, as on startup. It blanks the numbers,
+        ' the status text and its colour.
         If Double.IsNegativeInfinity(lgIndex) Then
 
+            LabelX23.Text = ""
             LabelX28.Text = ""
             LabelX29.Text = ""
             LabelX30.Text = ""
@@ -469,7 +470,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX13_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX13.TextChanged
 
-        If TextBoxX13.Text = "" Then
+        If Not IsNumeric(TextBoxX13.Text) Then
             Exit Sub
         End If
 
@@ -513,7 +514,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX11_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX11.TextChanged
 
-        If TextBoxX11.Text = "" Then
+        If Not IsNumeric(TextBoxX11.Text) Then
             Exit Sub
         End If
         If TextBoxX11.Text > 10000 Then
@@ -556,7 +557,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX10_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX10.TextChanged
 
-        If TextBoxX10.Text = "" Then
+        If Not IsNumeric(TextBoxX10.Text) Then
             Exit Sub
         End If
 

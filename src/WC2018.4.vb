@@ -29,11 +29,11 @@ Partial Public Class WC2018
     End Sub
 
     ''' <summary>
-    ''' Empty text exits before any conversion. Text &gt; 500 compares as numbers because the text
-    ''' is converted to Double.
+    ''' Text that is no number yet, such as empty text or a lone period, exits before any
+    ''' conversion. Text &gt; 500 compares as numbers because the text is converted to Double.
     ''' </summary>
     Private Sub TextBoxX9_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX9.TextChanged
-        If TextBoxX9.Text = "" Then
+        If Not IsNumeric(TextBoxX9.Text) Then
             Exit Sub
         ElseIf TextBoxX9.Text > 500 Then
             MessageBox.Show("Total alkalinity range 0 - 500 ppm")
@@ -82,7 +82,7 @@ Partial Public Class WC2018
     End Sub
 
     Private Sub TextBoxX8_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX8.TextChanged
-        If TextBoxX8.Text = "" Then
+        If Not IsNumeric(TextBoxX8.Text) Then
             Exit Sub
         ElseIf TextBoxX8.Text > 100 Then
             MessageBox.Show("pH range 0 - 100 ppm")
@@ -93,18 +93,26 @@ Partial Public Class WC2018
         Call Raz_calculation()
     End Sub
     ''' <summary>
+    ''' Val for a number that the current culture writes: its decimal separator reads as a period,
+    ''' so "7,5" is 7.5 where that separator is a comma. Empty text reads as 0.
+    ''' </summary>
+    Private Function CultureVal(text As String) As Double
+        Return Val(text.Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, "."))
+    End Function
+
+    ''' <summary>
     ''' Computes pHs from Ca, Mg, Alk and temperature z, then two index values and four verdict
     ''' labels. Na from TextBoxX13 enters only the index values, not pHs.
     ''' </summary>
     Sub Raz_calculation()
         Dim pHs, S, A, B, C, Ca, Mg, Alk, Na, z, Ryy, Ryz As Double
-        ' Val gives 0 for empty text and reads only the leading number, so a half-typed box yields
-        ' a number instead of throwing.
-        Na = Val(TextBoxX13.Text)
-        Ca = Val(TextBoxX11.Text)
-        Mg = Val(TextBoxX10.Text)
-        Alk = Val(TextBoxX9.Text)
-        z = Val(TextBoxX8.Text)
+        ' CultureVal gives 0 for empty text and reads only the leading number, so a half-typed box
+        ' yields a number instead of throwing.
+        Na = CultureVal(TextBoxX13.Text)
+        Ca = CultureVal(TextBoxX11.Text)
+        Mg = CultureVal(TextBoxX10.Text)
+        Alk = CultureVal(TextBoxX9.Text)
+        z = CultureVal(TextBoxX8.Text)
 
         ' Each term takes a base-10 log as Log(x)/Log(10). With Ca 100, Mg 100, Alk 100 and z 25,
         ' A is 0.1, B about 2.088, C 1.6 and S 2, so pHs is about 7.89.
@@ -150,13 +158,13 @@ Partial Public Class WC2018
         Ryy = Format(Na - pHs, "0.##")
         ' Ryz is read back from the label text, so both verdicts on it follow the rounded value
         ' shown on screen.
-        Ryz = Val(LabelX34.Text)
+        Ryz = CDbl(LabelX34.Text)
         LabelX33.Text = CStr(Ryy)
         ' Grazina atgal ciklu mastelio ir korozijos balais
         Select Case Ryz
             ' LabelX32 and LabelX36 grade the same Ryz on different scales. At 8.78 they read
             ' "Water is very aggressive" and "Heavy corrosion".
-            Case Is < 5.5 : LabelX32.Text = "Heavy scale will form" : LabelX32.BackColor = Color.DarkBlue : LabelX32.ForeColor = Color.White
+            Case Is <= 5.5 : LabelX32.Text = "Heavy scale will form" : LabelX32.BackColor = Color.DarkBlue : LabelX32.ForeColor = Color.White
             Case 5.51 To 6.2 : LabelX32.Text = "Scale will form" : LabelX32.BackColor = Color.LightBlue : LabelX32.ForeColor = Color.Black
             Case 6.21 To 6.8 : LabelX32.Text = "No difficulties" : LabelX32.BackColor = Color.Green : LabelX32.ForeColor = Color.White
             Case 6.81 To 8.5 : LabelX32.Text = "Water is aggressive" : LabelX32.BackColor = Color.DarkGray : LabelX32.ForeColor = Color.Black
@@ -187,7 +195,7 @@ Partial Public Class WC2018
             Case -0.5 To -0.000001 : LabelX54.Text = "Slightly corrosion but non-scale forming" : LabelX54.BackColor = Color.Orange : LabelX54.ForeColor = Color.Black
             Case 0 : LabelX54.Text = "Balanced but pitting corrosion possible" : LabelX54.BackColor = Color.LightGreen : LabelX54.ForeColor = Color.Black
             Case 0.000001 To 0.5 : LabelX54.Text = "Slightly scale forming and corrosive" : LabelX54.BackColor = Color.Tomato : LabelX54.ForeColor = Color.White
-            Case 0.500001 To 1.999999 : LabelX54.Text = "Scale forming but non corrosive" : LabelX54.BackColor = Color.Blue : LabelX54.ForeColor = Color.White
+            Case 0.500001 To 2 : LabelX54.Text = "Scale forming but non corrosive" : LabelX54.BackColor = Color.Blue : LabelX54.ForeColor = Color.White
         End Select
     End Sub
 
@@ -268,7 +276,7 @@ Partial Public Class WC2018
     End Sub
 
     Private Sub TextBoxX1_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX1.TextChanged
-        If TextBoxX1.Text = "" Then
+        If Not IsNumeric(TextBoxX1.Text) Then
             Exit Sub
         ElseIf TextBoxX1.Text > 1000 Then
             MessageBox.Show("Ca Hardness range 0 - 1000 mg/l")
@@ -302,7 +310,7 @@ Partial Public Class WC2018
     End Sub
 
     Private Sub TextBoxX2_TextChanged(sender As Object, e As EventArgs) Handles TextBoxX2.TextChanged
-        If TextBoxX2.Text = "" Then
+        If Not IsNumeric(TextBoxX2.Text) Then
             Exit Sub
         ElseIf TextBoxX2.Text > 500 Then
             MessageBox.Show("Ca Hardness range 0 - 500 mg/l")
@@ -319,8 +327,8 @@ Partial Public Class WC2018
     Sub hardness_calculator()
         Dim ca, mg, total_hardness As Double
         ' bendros kietumo istrepimo schema
-        ca = TextBoxX1.Text '  kalcio koncentracija miligramai/litre
-        mg = TextBoxX2.Text
+        ca = CultureVal(TextBoxX1.Text) '  kalcio koncentracija miligramai/litre
+        mg = CultureVal(TextBoxX2.Text)
         total_hardness = (2.5 * ca) + (4.1 * mg)
         LabelX5.Text = total_hardness & "  " & "mg/l"
         ' The first matching case wins, so exactly 60 is Soft and exactly 120 is Moderately Hard.

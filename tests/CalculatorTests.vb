@@ -1,10 +1,12 @@
 Public Class CalculatorTests
 
-    <Fact>
-    Sub Langelier_inputs_give_the_index_its_factors_and_the_indication()
-        Using f = Open()
-            Type(f, "TextBoxX4", "7.5", "TextBoxX3", "500", "TextBoxX5", "200", "TextBoxX6", "100", "TextBoxX7", "25")
-            Assert.Equal({"-0.08", "0.62", "1.91", "1.99"}, {Text(f, "LabelX28"), Text(f, "LabelX29"), Text(f, "LabelX30"), Text(f, "LabelX31")})
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("lt-LT")>
+    Sub Langelier_inputs_give_the_index_its_factors_and_the_indication(culture As String)
+        Using f = Open(culture)
+            Type(f, "TextBoxX4", Local("7.5")(0), "TextBoxX3", "500", "TextBoxX5", "200", "TextBoxX6", "100", "TextBoxX7", "25")
+            Assert.Equal(Local("-0.08", "0.62", "1.91", "1.99"), {Text(f, "LabelX28"), Text(f, "LabelX29"), Text(f, "LabelX30"), Text(f, "LabelX31")})
             Assert.Equal("Balanced", Text(f, "LabelX23"))
             Assert.Equal(Color.LightGreen, Find(Of LabelX)(f, "LabelX23").BackColor)
         End Using
@@ -35,12 +37,14 @@ Public Class CalculatorTests
         End Using
     End Sub
 
-    <Fact>
-    Sub Ryznar_inputs_give_pHs_RI_LSI_and_the_four_verdicts()
-        Using f = Open()
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("lt-LT")>
+    Sub Ryznar_inputs_give_pHs_RI_LSI_and_the_four_verdicts(culture As String)
+        Using f = Open(culture)
             Click(f, "Panel7")
             Type(f, "TextBoxX13", "7", "TextBoxX11", "100", "TextBoxX10", "100", "TextBoxX9", "100", "TextBoxX8", "25")
-            Assert.Equal({"7.89", "8.78", "-0.89"}, {Text(f, "LabelX35"), Text(f, "LabelX34"), Text(f, "LabelX33")})
+            Assert.Equal(Local("7.89", "8.78", "-0.89"), {Text(f, "LabelX35"), Text(f, "LabelX34"), Text(f, "LabelX33")})
             Assert.Equal("Water is very aggressive", Text(f, "LabelX32"))
             Assert.Equal("Heavy corrosion", Text(f, "LabelX36"))
             Assert.Equal("Under Saturated water with respect to calcium carbonate.", Text(f, "LabelX55"))
@@ -90,6 +94,9 @@ Public Class CalculatorTests
             Assert.Equal("141  mg/l", Text(f, "LabelX5"))
             Assert.Equal("Hard Water", Text(f, "LabelX8"))
             Assert.Equal(Color.Blue, Find(Of LabelX)(f, "LabelX8").BackColor)
+            Type(f, "TextBoxX2", "")
+            Find(Of Slider)(f, "Slider1").Value = 200
+            Assert.Equal("50  mg/l", Text(f, "LabelX5"))
         End Using
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class InputTests
 
     <Fact>
-    Sub Every_box_takes_digits_backspace_space_comma_and_one_dot_only()
+    Sub Every_box_takes_digits_backspace_space_comma_and_one_dot_only_and_text_of_them_that_is_no_number_yet()
         Using f = Open()
             For Each box In Boxes
                 For Each allowed In {"7"c, ChrW(8), " "c, ","c, "."c}
@@ -10,6 +10,7 @@ Public Class InputTests
                 Assert.True(Key(f, box, "a"c), box)
                 Type(f, box, "0.0")
                 Assert.True(Key(f, box, "."c), box)
+                Type(f, box, ".", box, "1 2")
             Next
         End Using
     End Sub

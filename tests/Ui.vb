@@ -11,7 +11,9 @@ Module Ui
     ''' <summary>Every input box of the three calculators.</summary>
     Friend ReadOnly Boxes As String() = {"TextBoxX1", "TextBoxX2", "TextBoxX3", "TextBoxX4", "TextBoxX5", "TextBoxX6", "TextBoxX7", "TextBoxX8", "TextBoxX9", "TextBoxX10", "TextBoxX11", "TextBoxX13"}
 
-    Function Open() As WCal2018.WC2018
+    ''' <summary>Opens the window with the thread's culture set to culture, as a user's system would set it.</summary>
+    Function Open(Optional culture As String = "en-US") As WCal2018.WC2018
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
         Dim form As New WCal2018.WC2018
         form.Show()
         Return form
@@ -23,6 +25,11 @@ Module Ui
 
     Function Text(form As Form, name As String) As String
         Return Find(Of Control)(form, name).Text
+    End Function
+
+    ''' <summary>The numbers as the current culture writes them: "." stands for its decimal separator.</summary>
+    Function Local(ParamArray numbers() As String) As String()
+        Return numbers.Select(Function(n) n.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)).ToArray()
     End Function
 
     Sub Type(form As Form, ParamArray boxesAndValues() As String)
