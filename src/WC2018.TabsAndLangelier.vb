@@ -1,7 +1,7 @@
 Partial Public Class WC2018
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub WC2018_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' CType throws InvalidCastException for any control that is not an MdiClient, so only the
         ' MDI client area takes the form colour. The empty Catch skips the rest.
         For Each ctl As Control In Me.Controls 'change all containers background color or form background color
@@ -358,38 +358,35 @@ Partial Public Class WC2018
     Sub LSI_calculation()
         ' CultureVal, like Val, ignores spaces and stops at the first character it cannot read, so
         ' "1 000" reads as 1000 but "1,000" reads as 1. Empty text reads as 0.
-        Dim half_pH = CultureVal(TextBoxX4.Text)
+        Dim pH = CultureVal(TextBoxX4.Text)
         Dim tds As Double = CultureVal(TextBoxX3.Text)
         Dim calHard = CultureVal(TextBoxX5.Text)
         Dim TAlk = CultureVal(TextBoxX6.Text)
-        Dim tmp_F = CultureVal(TextBoxX7.Text)
+        Dim tmp_C = CultureVal(TextBoxX7.Text)
 
         ''**** determing parameters to calculate langiler index*****'
-        Dim tmp_C As Double = tmp_F * 9 / 5 + 32
+        Dim tmp_F As Double = tmp_C * 9 / 5 + 32
         ' Cubic fit of the temperature factor in Fahrenheit. At 77 it is -0.2283 + 0.3557 + 0.4893
         ' = 0.617.
-        Dim C_7 As Double = (-5E-07 * tmp_C ^ 3) + (6.000000000000001E-05 * tmp_C ^ 2) + (0.0117 * tmp_C - 0.4116) '' temp factor
+        Dim tempFactor As Double = (-5E-07 * tmp_F ^ 3) + (6.000000000000001E-05 * tmp_F ^ 2) + (0.0117 * tmp_F - 0.4116)
         ' Math.Log is the natural log and 0.4341 is close to 1/ln 10, so this is roughly log10 of
         ' hardness minus 0.39. For example, 200 ppm gives 1.907. Zero hardness gives negative
         ' infinity, which the check below catches.
-        Dim C_8 As Double = (0.4341 * Math.Log(calHard)) - 0.3926
+        Dim calciumFactor As Double = (0.4341 * Math.Log(calHard)) - 0.3926
         ' Same base-10 scaling for alkalinity, so 100 ppm gives 1.992. Zero alkalinity also gives
         ' negative infinity.
-        Dim C_9 As Double = (0.4341 * Math.Log(TAlk)) - 0.0074
-
-        '' **** total disolve solid factor *****
-        Dim C_TDS As Double = tds
+        Dim alkalinityFactor As Double = (0.4341 * Math.Log(TAlk)) - 0.0074
 
         '' **** langiliar/Stability index calculation *****''
         Dim lgIndex As Double
         ' Dissolved solids only pick the constant, which steps by 0.1 at 1000 ppm. For example, pH
         ' 7.5, 25 C, hardness 200, alkalinity 100 and TDS 500 give 7.5 + 0.617 + 1.907 + 1.992 -
         ' 12.1 = -0.08, which is Balanced.
-        Select Case C_TDS
+        Select Case tds
             Case Is < 1000
-                lgIndex = half_pH + C_7 + C_8 + C_9 - 12.1
+                lgIndex = pH + tempFactor + calciumFactor + alkalinityFactor - 12.1
             Case Is >= 1000
-                lgIndex = half_pH + C_7 + C_8 + C_9 - 12.2
+                lgIndex = pH + tempFactor + calciumFactor + alkalinityFactor - 12.2
         End Select
         ' Reached whenever hardness or alkalinity is zero, as on startup. It blanks the numbers,
         ' the status text and its colour.
@@ -408,9 +405,9 @@ Partial Public Class WC2018
         ' "0.##" keeps up to two decimals and drops trailing zeros, so -0.0842 shows as -0.08 and
         ' 2.00 as 2.
         LabelX28.Text = Format(lgIndex, "0.##")
-        LabelX29.Text = Format(C_7, "0.##")
-        LabelX30.Text = Format(C_8, "0.##")
-        LabelX31.Text = Format(C_9, "0.##")
+        LabelX29.Text = Format(tempFactor, "0.##")
+        LabelX30.Text = Format(calciumFactor, "0.##")
+        LabelX31.Text = Format(alkalinityFactor, "0.##")
 
         ' Cases are tried in order, so exactly -0.5 or 0.5 falls in the first case and reads
         ' Balanced. The test uses the unrounded value, not the two-decimal display.
