@@ -41,7 +41,7 @@ Partial Public Class WC2018
         ' Slider9 has no tenths scaling, so CInt rounds the entry to whole ppm. For example, 120.6
         ' becomes 121.
         Slider9.Value = CInt(TextBoxX9.Text)
-        Call Raz_calculation()
+        Call RSI_calculation()
     End Sub
 
     Private Sub Slider8_MouseHover(sender As Object, e As EventArgs) Handles Slider8.MouseHover
@@ -55,7 +55,7 @@ Partial Public Class WC2018
     ''' </summary>
     Private Sub Slider8_ValueChanged(sender As Object, e As EventArgs) Handles Slider8.ValueChanged
         TextBoxX8.Text = Slider8.Value / 10
-        Call Raz_calculation()
+        Call RSI_calculation()
     End Sub
 
 
@@ -88,9 +88,9 @@ Partial Public Class WC2018
             MessageBox.Show("pH range 0 - 100 ppm")
         End If
         ' The text is in whole units and the slider in tenths: 25.3 becomes 253. This handler and
-        ' Slider8_ValueChanged both rerun Raz_calculation.
+        ' Slider8_ValueChanged both rerun RSI_calculation.
         Slider8.Value = CInt(TextBoxX8.Text * 10)
-        Call Raz_calculation()
+        Call RSI_calculation()
     End Sub
     ''' <summary>
     ''' Val for a number that the current culture writes: its decimal separator reads as a period,
@@ -101,29 +101,29 @@ Partial Public Class WC2018
     End Function
 
     ''' <summary>
-    ''' Computes pHs from Ca, Mg, Alk and temperature z, then two index values and four verdict
-    ''' labels. Na from TextBoxX13 enters only the index values, not pHs.
+    ''' Computes pHs from TDS, calcium hardness, alkalinity and temperature, then two index values
+    ''' and four verdict labels. The pH from TextBoxX13 enters only the index values, not pHs.
     ''' </summary>
-    Sub Raz_calculation()
-        Dim pHs, S, A, B, C, Ca, Mg, Alk, Na, z, Ryy, Ryz As Double
+    Sub RSI_calculation()
+        Dim pHs, S, A, B, C, tds, calHard, TAlk, pH, tmp_C, lsi, ri As Double
         ' CultureVal gives 0 for empty text and reads only the leading number, so a half-typed box
         ' yields a number instead of throwing.
-        Na = CultureVal(TextBoxX13.Text)
-        Ca = CultureVal(TextBoxX11.Text)
-        Mg = CultureVal(TextBoxX10.Text)
-        Alk = CultureVal(TextBoxX9.Text)
-        z = CultureVal(TextBoxX8.Text)
+        pH = CultureVal(TextBoxX13.Text)
+        tds = CultureVal(TextBoxX11.Text)
+        calHard = CultureVal(TextBoxX10.Text)
+        TAlk = CultureVal(TextBoxX9.Text)
+        tmp_C = CultureVal(TextBoxX8.Text)
 
-        ' Each term takes a base-10 log as Log(x)/Log(10). With Ca 100, Mg 100, Alk 100 and z 25,
-        ' A is 0.1, B about 2.088, C 1.6 and S 2, so pHs is about 7.89.
-        A = ((Log(Ca) / Log(10) - 1) / 10)
-        ' Adding 273 turns z from Celsius into kelvin before the log.
-        B = ((-13.12 * (Log(z + 273) / Log(10))) + 34.55)
-        C = Log(Mg) / Log(10) - 0.4
-        S = Log(Alk) / Log(10)
+        ' Each term takes a base-10 log as Log(x)/Log(10). With TDS, calcium hardness and alkalinity
+        ' at 100 and 25 C, A is 0.1, B about 2.088, C 1.6 and S 2, so pHs is about 7.89.
+        A = ((Log(tds) / Log(10) - 1) / 10)
+        ' Adding 273 turns the temperature from Celsius into kelvin before the log.
+        B = ((-13.12 * (Log(tmp_C + 273) / Log(10))) + 34.55)
+        C = Log(calHard) / Log(10) - 0.4
+        S = Log(TAlk) / Log(10)
         pHs = (9.3 + A + B) - (C + S)
-        ' A zero Ca, Mg or Alk gives an infinite log. Ca and Mg both zero give infinity minus
-        ' infinity, which is NaN. In either case every result label is emptied and the method
+        ' A zero TDS, calcium hardness or alkalinity gives an infinite log. TDS and calcium hardness
+        ' both zero give infinity minus infinity, which is NaN. In either case every result label is emptied and the method
         ' stops before formatting, but the label colours are kept.
         If Double.IsNaN(pHs) Then
             LabelX32.Text = ""
@@ -150,19 +150,19 @@ Partial Public Class WC2018
 
         ' "#.##" drops a leading zero, so 0.5 shows as ".5".
         LabelX35.Text = Format(pHs, "#.##")
-        ' With pHs 7.89 and Na 7, this gives 2 × 7.89 − 7 = 8.78.
-        LabelX34.Text = Format((pHs * 2) - Na, "0.##")
-        ' Format returns rounded text that converts back into Ryy, so Ryy carries at most two
+        ' With pHs 7.89 and pH 7, this gives 2 × 7.89 − 7 = 8.78.
+        LabelX34.Text = Format((pHs * 2) - pH, "0.##")
+        ' Format returns rounded text that converts back into lsi, so lsi carries at most two
         ' decimals. Values within 0.005 of zero become exactly 0 and reach the neutral cases
-        ' below. With the same numbers, Ryy is −0.89.
-        Ryy = Format(Na - pHs, "0.##")
-        ' Ryz is read back from the label text, so both verdicts on it follow the rounded value
+        ' below. With the same numbers, lsi is −0.89.
+        lsi = Format(pH - pHs, "0.##")
+        ' ri is read back from the label text, so both verdicts on it follow the rounded value
         ' shown on screen.
-        Ryz = CDbl(LabelX34.Text)
-        LabelX33.Text = CStr(Ryy)
+        ri = CDbl(LabelX34.Text)
+        LabelX33.Text = CStr(lsi)
         ' Grazina atgal ciklu mastelio ir korozijos balais
-        Select Case Ryz
-            ' LabelX32 and LabelX36 grade the same Ryz on different scales. At 8.78 they read
+        Select Case ri
+            ' LabelX32 and LabelX36 grade the same ri on different scales. At 8.78 they read
             ' "Water is very aggressive" and "Heavy corrosion".
             Case Is <= 5.5 : LabelX32.Text = "Heavy scale will form" : LabelX32.BackColor = Color.DarkBlue : LabelX32.ForeColor = Color.White
             Case 5.51 To 6.2 : LabelX32.Text = "Scale will form" : LabelX32.BackColor = Color.LightBlue : LabelX32.ForeColor = Color.Black
@@ -170,7 +170,7 @@ Partial Public Class WC2018
             Case 6.81 To 8.5 : LabelX32.Text = "Water is aggressive" : LabelX32.BackColor = Color.DarkGray : LabelX32.ForeColor = Color.Black
             Case Is > 8.5 : LabelX32.Text = "Water is very aggressive" : LabelX32.BackColor = Color.Black : LabelX32.ForeColor = Color.White
         End Select
-        Select Case Ryz
+        Select Case ri
             Case Is < 4 : LabelX36.Text = "Not Applied" : LabelX36.BackColor = Color.Transparent : LabelX36.ForeColor = Color.White
             Case 4 To 5 : LabelX36.Text = "Heavy scale" : LabelX36.BackColor = Color.Black : LabelX36.ForeColor = Color.White
             Case 5.01 To 6 : LabelX36.Text = "Light scale" : LabelX36.BackColor = Color.DarkGray : LabelX36.ForeColor = Color.Black
@@ -179,16 +179,16 @@ Partial Public Class WC2018
             Case 7.51 To 9 : LabelX36.Text = "Heavy corrosion" : LabelX36.BackColor = Color.Blue : LabelX36.ForeColor = Color.White
             Case Is > 9 : LabelX36.Text = "Corrosion intolerable" : LabelX36.BackColor = Color.Red : LabelX36.ForeColor = Color.White
         End Select
-        Select Case Ryy
-            ' Only the sign of Ryy matters here. For example, −0.89 reads as under saturated, on
+        Select Case lsi
+            ' Only the sign of lsi matters here. For example, −0.89 reads as under saturated, on
             ' red.
             Case Is < 0 : LabelX55.Text = "Under Saturated water with respect to calcium carbonate." : LabelX55.BackColor = Color.Red : LabelX55.ForeColor = Color.White
             Case Is = 0 : LabelX55.Text = "Water is considered to be neutral. Neither scale-forming nor scale removing." : LabelX55.BackColor = Color.Green : LabelX55.ForeColor = Color.White
             Case Is > 0 : LabelX55.Text = "Supersaturated water with respect to calcium carbonate / scale forming may occur." : LabelX55.BackColor = Color.Blue : LabelX55.ForeColor = Color.White
         End Select
-        Select Case Ryy
+        Select Case lsi
             ' Cases are tried in order, so anything beyond ±2 shows "NA" before the ranges below
-            ' are tested. Ryy −0.89 falls in the first range and reads "Serious corrosion".
+            ' are tested. lsi −0.89 falls in the first range and reads "Serious corrosion".
             Case Is < -2 : LabelX54.Text = "NA" : LabelX54.BackColor = Color.Transparent : LabelX54.ForeColor = Color.Black
             Case Is > 2 : LabelX54.Text = "NA" : LabelX54.BackColor = Color.Transparent : LabelX54.ForeColor = Color.Black
             Case -2 To -0.4999999 : LabelX54.Text = "Serious corrosion" : LabelX54.BackColor = Color.Red : LabelX54.ForeColor = Color.White
@@ -201,8 +201,8 @@ Partial Public Class WC2018
 
     ''' <summary>
     ''' Writing 0 fires each box's TextChanged. The X1, X2, X8 and X9 handlers move their sliders,
-    ''' and X8 and X9 rerun Raz_calculation. Once Ca, Mg and Alk are zero, the NaN or infinity
-    ''' branch empties the index labels.
+    ''' and X8 and X9 rerun RSI_calculation. Once TDS, calcium hardness and alkalinity are zero,
+    ''' the NaN or infinity branch empties the index labels.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         TextBoxX1.Text = 0
@@ -217,7 +217,7 @@ Partial Public Class WC2018
         TextBoxX5.Text = 0
         TextBoxX6.Text = 0
         TextBoxX7.Text = 0
-        ' The emptying branches in Raz_calculation keep the old back colours, so they are reset
+        ' The emptying branches in RSI_calculation keep the old back colours, so they are reset
         ' here.
         LabelX23.BackColor = Color.Transparent
         LabelX36.BackColor = Color.Transparent

@@ -36,7 +36,7 @@ Partial Public Class WC2018
         LabelX23.Text = ""
         LabelX23.BackColor = Color.Transparent
 
-        'RAZ
+        'RSI
         TextBoxX8.Text = 0
         TextBoxX9.Text = 0
         TextBoxX10.Text = 0
@@ -440,7 +440,7 @@ Partial Public Class WC2018
     Private Sub Slider13_ValueChanged(sender As Object, e As EventArgs) Handles Slider13.ValueChanged
         ' Same hundredths scale as Slider4, used for the pH on the second page.
         TextBoxX13.Text = Slider13.Value / 100
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     Private Sub TextBoxX13_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX13.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
@@ -476,7 +476,7 @@ Partial Public Class WC2018
         End If
 
         Slider13.Value = TextBoxX13.Text * 100
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     ''''''''''''''''''------------------------'''''''''''''''''''''''''
     Private Sub Slider11_MouseHover(sender As Object, e As EventArgs) Handles Slider11.MouseHover
@@ -484,7 +484,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub Slider11_ValueChanged(sender As Object, e As EventArgs) Handles Slider11.ValueChanged
         TextBoxX11.Text = Slider11.Value
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     Private Sub TextBoxX11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX11.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
@@ -519,7 +519,7 @@ Partial Public Class WC2018
         End If
 
         Slider11.Value = TextBoxX11.Text
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     ''''''''''''''''''------------------------'''''''''''''''''''''''''
     Private Sub Slider10_MouseHover(sender As Object, e As EventArgs) Handles Slider10.MouseHover
@@ -527,7 +527,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub Slider10_ValueChanged(sender As Object, e As EventArgs) Handles Slider10.ValueChanged
         TextBoxX10.Text = Slider10.Value
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     Private Sub TextBoxX10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX10.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
@@ -563,7 +563,7 @@ Partial Public Class WC2018
         End If
 
         Slider10.Value = TextBoxX10.Text
-        Raz_calculation()
+        RSI_calculation()
     End Sub
     '''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub Slider9_MouseHover(sender As Object, e As EventArgs) Handles Slider9.MouseHover
@@ -571,7 +571,7 @@ Partial Public Class WC2018
     End Sub
     Private Sub Slider9_ValueChanged(sender As Object, e As EventArgs) Handles Slider9.ValueChanged
         TextBoxX9.Text = Slider9.Value
-        Raz_calculation()
+        RSI_calculation()
 
     End Sub
 End Class
