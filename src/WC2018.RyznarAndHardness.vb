@@ -6,13 +6,13 @@ Partial Public Class WC2018
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Lets through digits, backspace (code 8), space, comma and a single period. Any other key is
+    ''' Lets through digits, backspace, space, comma and a single period. Any other key is
     ''' swallowed by setting Handled. A period is refused once the text already holds one.
     ''' </summary>
     Private Sub TextBoxX9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX9.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf e.KeyChar = ControlChars.Back Then
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then
             e.KeyChar = " "
@@ -65,7 +65,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX8_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX8.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf e.KeyChar = ControlChars.Back Then
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then
             e.KeyChar = " "
@@ -259,7 +259,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX1.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf e.KeyChar = ControlChars.Back Then
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then
             e.KeyChar = " "
@@ -293,7 +293,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX2.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf e.KeyChar = ControlChars.Back Then
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then
             e.KeyChar = " "

@@ -131,10 +131,9 @@ Partial Public Class WC2018
     End Sub
     Private Sub TextBoxX4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX4.KeyPress
         ' Leaving Handled false lets the key through, and the KeyChar assignments change nothing.
-        ' Backspace is Asc 8.
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -186,7 +185,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX3.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -230,7 +229,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX5.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -274,7 +273,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX6.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -319,7 +318,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX7.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -445,7 +444,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX13_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX13.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -489,7 +488,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX11.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
@@ -532,7 +531,7 @@ Partial Public Class WC2018
     Private Sub TextBoxX10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxX10.KeyPress
         If e.KeyChar >= "0" And e.KeyChar <= "9" Then 'allow only numbers
             e.KeyChar = e.KeyChar
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow only backspace
+        ElseIf e.KeyChar = ControlChars.Back Then 'allow only backspace
             e.KeyChar = e.KeyChar
         ElseIf e.KeyChar = " " Then 'allow only sapces
             e.KeyChar = " "
