@@ -133,7 +133,6 @@ Partial Public Class WC2018
             LabelX33.Text = ""
             LabelX34.Text = ""
             LabelX35.Text = ""
-            LabelX36.Text = ""
             Exit Sub
         End If
         If Double.IsInfinity(pHs) Then
@@ -144,7 +143,6 @@ Partial Public Class WC2018
             LabelX33.Text = ""
             LabelX34.Text = ""
             LabelX35.Text = ""
-            LabelX36.Text = ""
             Exit Sub
         End If
 
@@ -385,7 +383,6 @@ Partial Public Class WC2018
             tempPoint.X = Me.Location.X + (e.X - MouseDownX)
             tempPoint.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = tempPoint
-            tempPoint = Nothing
         End If
     End Sub
 
@@ -416,7 +413,6 @@ Partial Public Class WC2018
             tempPoint.X = Me.Location.X + (e.X - MouseDownX)
             tempPoint.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = tempPoint
-            tempPoint = Nothing
         End If
     End Sub
 
@@ -443,7 +439,6 @@ Partial Public Class WC2018
             tempPoint.X = Me.Location.X + (e.X - MouseDownX)
             tempPoint.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = tempPoint
-            tempPoint = Nothing
         End If
     End Sub
 
