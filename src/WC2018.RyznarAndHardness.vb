@@ -123,8 +123,8 @@ Partial Public Class WC2018
         S = Log(TAlk) / Log(10)
         pHs = (9.3 + A + B) - (C + S)
         ' A zero TDS, calcium hardness or alkalinity gives an infinite log. TDS and calcium hardness
-        ' both zero give infinity minus infinity, which is NaN. In either case every result label is emptied and the method
-        ' stops before formatting, but the label colours are kept.
+        ' both zero give infinity minus infinity, which is NaN. In either case every result label is
+        ' emptied and the method stops before formatting, but the label colours are kept.
         If Double.IsNaN(pHs) Then
             LabelX32.Text = ""
             LabelX55.Text = ""
